@@ -1,0 +1,65 @@
+Partial Class Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents timMatrix As System.Windows.Forms.Timer
+    Friend WithEvents tbrClear As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tbrRed As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tbrBlue As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tbrUpperCase As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tbrHelpAbout As System.Windows.Forms.ToolStripButton
+    Friend WithEvents LabelProductName As System.Windows.Forms.Label
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents aLabelProductName As System.Windows.Forms.Label
+    Friend WithEvents panRAM As System.Windows.Forms.Panel
+    Friend WithEvents Status As System.Windows.Forms.StatusStrip
+    Friend WithEvents lblStatus As System.Windows.Forms.ToolStripStatusLabel
+    Friend WithEvents ColorDialog As System.Windows.Forms.ColorDialog
+    Friend WithEvents TabPage5Opcje As System.Windows.Forms.TabPage
+    Public WithEvents fileJęzyk As Microsoft.VisualBasic.Compatibility.VB6.FileListBox
+    Friend WithEvents grbSeting As System.Windows.Forms.GroupBox
+    Friend WithEvents chkPamięć As System.Windows.Forms.CheckBox
+    Friend WithEvents chk5x11 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkDźwięk As System.Windows.Forms.CheckBox
+    Friend WithEvents chkModyfikacja As System.Windows.Forms.CheckBox
+    Friend WithEvents TabPage2Edytor As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage6Info As System.Windows.Forms.TabPage
+    Friend WithEvents TabControl As System.Windows.Forms.TabControl
+    Friend WithEvents timRun As System.Windows.Forms.Timer
+    Friend WithEvents OpenFile As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents PicMatryca As System.Windows.Forms.PictureBox
+    Friend WithEvents picLogo As System.Windows.Forms.PictureBox
+    Public WithEvents lblProductName As System.Windows.Forms.Label
+    Public WithEvents lblTrans As System.Windows.Forms.Label
+    Public WithEvents lblWWW As System.Windows.Forms.Label
+    Public WithEvents lblCopyright As System.Windows.Forms.Label
+    Public WithEvents lblVersion As System.Windows.Forms.Label
+    Friend WithEvents TableLayoutPanel2 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents chkBlokada As System.Windows.Forms.CheckBox
+    Friend WithEvents TabPage3Projekt As System.Windows.Forms.TabPage
+    Friend WithEvents grbCGRAM As System.Windows.Forms.GroupBox
+    Friend WithEvents lblczas As System.Windows.Forms.Label
+    Friend WithEvents TPg0 As System.Windows.Forms.TextBox
+    Friend WithEvents TpanCG As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents tpanCG_wsk As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents TpanCGRAM As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents grbInfo As System.Windows.Forms.GroupBox
+    Friend WithEvents lblAllRights As System.Windows.Forms.Label
+    Public WithEvents lblHomepage As System.Windows.Forms.Label
+    Friend WithEvents picKolor3 As System.Windows.Forms.PictureBox
+    Friend WithEvents picKolor1 As System.Windows.Forms.PictureBox
+    Friend WithEvents picKolor2 As System.Windows.Forms.PictureBox
+    Friend WithEvents panKolory As System.Windows.Forms.Panel
+    Friend WithEvents timKolory As System.Windows.Forms.Timer
+    Friend WithEvents chkKolory As System.Windows.Forms.CheckBox
+    Friend WithEvents picKolor0 As System.Windows.Forms.PictureBox
+    Friend WithEvents picK3 As PictureBox
+    Friend WithEvents picK2 As PictureBox
+    Friend WithEvents picK1 As PictureBox
+    Friend WithEvents picK0 As PictureBox
+    Friend WithEvents picK_1 As PictureBox
+    Friend WithEvents picK_0 As PictureBox
+    Friend WithEvents timShiftL As System.Windows.Forms.Timer
+    Friend WithEvents timShiftR As System.Windows.Forms.Timer
+    Public WithEvents lblHome As System.Windows.Forms.Label
+
+End Class
