@@ -10,18 +10,18 @@ Partial Public Class Main
     Public Shared Property Graphics As System.Drawing.Graphics
 
 
-    Public Sub Folder_Change(ByVal sender As Object, ByVal e As System.EventArgs)
+    Public Sub Folder_Change(ByVal sender As Object, ByVal e As System.EventArgs) Handles Folder.Change
         On Error Resume Next
         File.Path = Folder.Path
         lblFileFound.Text = File.Items.Count & " " & language.tekst(11)
     End Sub
 
-    Private Sub DRV_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub DRV_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Drive.SelectedIndexChanged
         On Error Resume Next
         Folder.Path = Drive.Drive
     End Sub
 
-    Private Sub FIL_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub FIL_SelectedIndexChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles File.SelectedIndexChanged
         wczytaj_plik()
 
     End Sub
@@ -135,7 +135,7 @@ Partial Public Class Main
         End If
     End Sub
 
-    Private Sub cbJęzyk_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub cbJęzyk_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbJęzyk.SelectedIndexChanged
         cbJęzyk.Enabled = False
         cbJęzyk.Enabled = True
         ' Re-selecting the current language does not reload it.
@@ -159,7 +159,7 @@ Partial Public Class Main
         End Select
     End Sub
 
-    Private Sub cbJęzyk_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub cbJęzyk_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles cbJęzyk.MouseDown
         Dim index As Byte
         fileJęzyk.Refresh()
         cbJęzyk.Items.Clear()
@@ -174,7 +174,7 @@ Partial Public Class Main
         cbJęzyk.Text = ""
     End Sub
 
-    Private Sub TabPage3Sim_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TabPage3Sim_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabPage3Projekt.MouseDown
         kursor_off()
     End Sub
 
@@ -182,15 +182,15 @@ Partial Public Class Main
         lblStatus.Text = tekst(170)
     End Sub
 
-    Private Sub Drive_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Drive_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Drive.MouseEnter
         lblStatus.Text = tekst(180)
     End Sub
 
-    Private Sub Folder_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub Folder_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles Folder.MouseEnter
         lblStatus.Text = tekst(181)
     End Sub
 
-    Private Sub File_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub File_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles File.MouseEnter
         lblStatus.Text = tekst(182)
     End Sub
 
@@ -198,7 +198,7 @@ Partial Public Class Main
         lblStatus.Text = tekst(208)
     End Sub
 
-    Private Sub panTXT_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub panTXT_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles panTXT.MouseEnter
         lblStatus.Text = tekst(240)
     End Sub
 
@@ -206,11 +206,11 @@ Partial Public Class Main
         lblStatus.Text = tekst(241)
     End Sub
 
-    Private Sub rad_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub rad_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles rad1x16.MouseEnter, rad1x20.MouseEnter, rad2x8.MouseEnter, rad2x16.MouseEnter, rad2x20.MouseEnter, rad2x40.MouseEnter, rad4x16.MouseEnter, rad4x20.MouseEnter
         lblStatus.Text = tekst(280)
     End Sub
 
-    Private Sub cbJęzyk_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub cbJęzyk_MouseEnter(ByVal sender As Object, ByVal e As System.EventArgs) Handles cbJęzyk.MouseEnter
         lblStatus.Text = tekst(281)
     End Sub
 
@@ -235,7 +235,7 @@ Partial Public Class Main
     End Sub
 
     Private Sub txtCzas_MouseDown(ByVal sender As Object, _
-ByVal e As System.Windows.Forms.MouseEventArgs)
+ByVal e As System.Windows.Forms.MouseEventArgs) Handles TPg0.MouseDown
         kursor_off()
     End Sub
 
@@ -502,7 +502,7 @@ ByVal e As System.Windows.Forms.MouseEventArgs)
         matrix.Przelicz_()
     End Sub
 
-    Private Sub lblEmail_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub lblEmail_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblEmail.Click
         mail("info@lcdtools.example", "Lcd_Express", "")
     End Sub
 

@@ -6,7 +6,7 @@ Partial Public Class Main
     ''' Moves the one shared set of display cells into the tables of the selected size. A control
     ''' has only one parent, so adding it here takes it out of whichever layout held it before.
     ''' </summary>
-    Private Sub rad_LCD_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub rad_LCD_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rad1x16.CheckedChanged, rad1x20.CheckedChanged, rad2x8.CheckedChanged, rad2x16.CheckedChanged, rad2x20.CheckedChanged, rad2x40.CheckedChanged, rad4x16.CheckedChanged, rad4x20.CheckedChanged
         If Not baza.LCD_ready Then Exit Sub
 
         Dim i, val As Byte
@@ -201,7 +201,7 @@ Partial Public Class Main
         End If
 
     End Sub
-    Private Sub chkNoCLR_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub chkNoCLR_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TPm8.MouseClick
 
         ' Running timers and the cursor are stopped first so they do not change the screen while
         ' the entry is rewritten.
@@ -232,7 +232,7 @@ Partial Public Class Main
 
         zmianaCLR = False
 
-        oznacz_TXT(indexE)
+        matrix.oznacz_TXT(indexE)
 
     End Sub
     Private Sub NowyS()
@@ -244,7 +244,7 @@ Partial Public Class Main
 
         ' Clears all 32 thumbnails of one page and all 256 slots of S, which hold 8 pages of 32.
         For i = 0 To 31 Step 1
-            picTXT(i).Image = My.Resources._0
+            matrix.picTXT(i).Image = My.Resources._0
         Next
         For i = 0 To 255 Step 1
             S(i) = ""
@@ -398,10 +398,10 @@ Partial Public Class Main
 
         For i = 0 To 31 Step 1
 
-            oznacz_TXT(i)
+            matrix.oznacz_TXT(i)
 
             ' Labels show the absolute slot in S, page base plus i. On page 64, label 5 reads 69.
-            lblTXT(i).Text = pozycja_rad + i.ToString
+            matrix.lblTXT(i).Text = pozycja_rad + i.ToString
 
         Next
 
@@ -412,10 +412,10 @@ Partial Public Class Main
 
         SnaLCD()
 
-        wybierz_TXT()
+        matrix.wybierz_TXT()
 
     End Sub
-    Private Sub rad_Formaty_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub rad_Formaty_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles rad0.Click, rad32.Click, rad64.Click, rad96.Click, rad128.Click, rad160.Click, rad192.Click, rad224.Click
 
         zakończ()
 
@@ -493,10 +493,10 @@ Partial Public Class Main
         Select Case klawisz
             ' Each matrix edit first clears memoryBlokada.
             Case 0 : memoryBlokada = False : matrix.zeruj()
-            Case 1 : memoryBlokada = False : ustaw()
-            Case 2 : memoryBlokada = False : negatyw()
-            Case 3 : memoryBlokada = False : Lustro_h()
-            Case 4 : memoryBlokada = False : Lustro_v()
+            Case 1 : memoryBlokada = False : matrix.ustaw()
+            Case 2 : memoryBlokada = False : matrix.negatyw()
+            Case 3 : memoryBlokada = False : matrix.Lustro_h()
+            Case 4 : memoryBlokada = False : matrix.Lustro_v()
             Case 5 : My.Computer.Clipboard.SetText(kopiuj_dane(kopia))
             Case 6
                 make.Text = TLL.Text
@@ -511,8 +511,8 @@ Partial Public Class Main
 
                         ' Each character's image is turned into bajt and recalculated before
                         ' kopiuj_dane formats it, so these three calls must stay in this order.
-                        FontNaBajty(bajt, picRAM(j).Image)
-                        Przelicz_()
+                        FontNaBajty(bajt, matrix.picRAM(j).Image)
+                        matrix.Przelicz_()
 
                         temp = temp & kopiuj_dane(j) & vbCrLf
 
@@ -528,8 +528,8 @@ Partial Public Class Main
                     ile = baza.ile
                     For j = 0 To ile Step 1
 
-                        FontNaBajty(bajt, picRAM(j).Image)
-                        Przelicz_()
+                        FontNaBajty(bajt, matrix.picRAM(j).Image)
+                        matrix.Przelicz_()
 
                         temp = temp & kopiuj_dane(j) & vbCrLf
 
@@ -543,8 +543,8 @@ Partial Public Class Main
                     ile = baza.ile
                     For j = 0 To ile Step 1
 
-                        FontNaBajty(bajt, picRAM(j).Image)
-                        Przelicz_()
+                        FontNaBajty(bajt, matrix.picRAM(j).Image)
+                        matrix.Przelicz_()
 
                         temp = temp & vbTab & kopiuj_dane(j) & vbCrLf
 
@@ -553,10 +553,10 @@ Partial Public Class Main
                     Next
                 End If
 
-                Przelicz()
+                matrix.Przelicz()
                 make.txtKarta.Text = temp
 
-            Case 7 : look()
+            Case 7 : matrix.look()
         End Select
 
     End Sub

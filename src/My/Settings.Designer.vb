@@ -42,6 +42,17 @@ Namespace My
                 Return defaultInstance
             End Get
         End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(), _
+         Global.System.Configuration.DefaultSettingValueAttribute("")> _
+        Public Property ostatni_projekt() As String
+            Get
+                Return CType(Me("ostatni_projekt"), String)
+            End Get
+            Set(ByVal value As String)
+                Me("ostatni_projekt") = value
+            End Set
+        End Property
     End Class
 End Namespace
 
