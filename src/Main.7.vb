@@ -17,7 +17,7 @@ Partial Public Class Main
         baza.LCD_ready = True
         rad_LCD_CheckedChanged(Me, EventArgs.Empty)
         ' język z folderu programu
-        fileJęzyk.Path = My.Application.Info.DirectoryPath
+        fileJęzyk.Path = AppDomain.CurrentDomain.BaseDirectory
         załadujJęzyk()
         Drive.Drive = IO.Path.GetPathRoot(CurDir())
         Folder.Path = CurDir()

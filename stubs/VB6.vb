@@ -5,7 +5,9 @@ Namespace Microsoft.VisualBasic.Compatibility.VB6
     ''' <summary>Nazwa programu (bez rozszerzenia).</summary>
     Public Module Support
         Public Function GetEXEName() As String
-            Return IO.Path.GetFileNameWithoutExtension(Global.System.Reflection.Assembly.GetEntryAssembly().Location)
+            ' bez programu wejściowego (np. gdy ładuje go host testów) - program, który woła
+            Dim program = If(Global.System.Reflection.Assembly.GetEntryAssembly(), Global.System.Reflection.Assembly.GetCallingAssembly())
+            Return IO.Path.GetFileNameWithoutExtension(program.Location)
         End Function
     End Module
 

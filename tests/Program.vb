@@ -1,0 +1,87 @@
+Imports System.Reflection
+Imports System.Threading
+
+''' <summary>Uruchamia program jego własnym startem (Main i jego Load) na osobnym wątku okien.</summary>
+Public Class Program
+    Private Shared gotowy As New ManualResetEvent(False)
+    Private Shared blokada As New Object
+
+    Public Shared ReadOnly Property okno As Main
+        Get
+            SyncLock blokada
+                If wątek Is Nothing Then
+                    wątek = New Thread(Sub()
+                                           Dim f = Global.LCD.My.MyProject.Forms.Main
+                                           główne = f
+                                           AddHandler f.Shown, Sub() gotowy.Set()
+                                           AddHandler Application.ThreadException, Sub(o, e)
+                                                                                   błąd = e.Exception
+                                                                                   gotowy.Set()
+                                                                               End Sub
+                                           Application.Run(f)
+                                       End Sub)
+                    wątek.SetApartmentState(ApartmentState.STA)
+                    wątek.IsBackground = True
+                    wątek.Start()
+                    gotowy.WaitOne(120000)
+                End If
+                If błąd IsNot Nothing Then Throw New Exception("start", błąd)
+            End SyncLock
+            Return główne
+        End Get
+    End Property
+    Private Shared wątek As Thread
+    Private Shared błąd As Exception
+    Private Shared główne As Main
+
+    ''' <summary>Wykonuje kod na wątku okien.</summary>
+    Public Shared Function W(Of T)(ByVal f As Func(Of T)) As T
+        Return okno.Invoke(f)
+    End Function
+
+    Public Shared Sub W(ByVal a As Action)
+        okno.Invoke(a)
+    End Sub
+
+    ''' <summary>Zgłasza zdarzenie kontrolki tak, jak robi to Windows Forms (On + nazwa).</summary>
+    Public Shared Sub zdarzenie(ByVal kontrolka As Object, ByVal nazwa As String, Optional ByVal e As EventArgs = Nothing)
+        W(Sub() kontrolka.GetType().GetMethod("On" & nazwa, BindingFlags.NonPublic Or BindingFlags.Instance Or BindingFlags.Public).Invoke(kontrolka, {If(e, EventArgs.Empty)}))
+    End Sub
+
+    Public Shared Sub wciśnij(ByVal kontrolka As Object, Optional ByVal przycisk As MouseButtons = MouseButtons.Left)
+        zdarzenie(kontrolka, "MouseDown", New MouseEventArgs(przycisk, 1, 2, 2, 0))
+    End Sub
+
+    ''' <summary>Prywatne pole lub metoda obiektu.</summary>
+    Public Shared Function pole(ByVal o As Object, ByVal nazwa As String) As Object
+        Return o.GetType().GetField(nazwa, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(o)
+    End Function
+
+    Public Shared ReadOnly Property matrix As matryca
+        Get
+            Return pole(okno, "matrix")
+        End Get
+    End Property
+
+    ''' <summary>Czeka na okno komunikatu, zwraca jego tekst i zamyka je przyciskiem o tekście przycisk.</summary>
+    Public Shared Function komunikat(ByVal akcja As Action, Optional ByVal przycisk As String = "OK") As String
+        okno.BeginInvoke(akcja)
+        For i = 1 To 200
+            Thread.Sleep(50)
+            Dim tekst As String = W(Function()
+                                        For Each f As Form In Application.OpenForms
+                                            If f.Modal Then
+                                                Dim t = String.Join(" ", f.Controls.Cast(Of Control).Select(Function(c) c.Text))
+                                                For Each b In f.Controls.OfType(Of Button)()
+                                                    If b.Text.Replace("&", "") = przycisk Then b.PerformClick()
+                                                Next
+                                                Return t
+                                            End If
+                                        Next
+                                        Return Nothing
+                                    End Function)
+            If tekst IsNot Nothing Then W(Sub() Application.DoEvents()) : Return tekst
+        Next
+        Return Nothing
+    End Function
+End Class
