@@ -139,8 +139,9 @@ Partial Public Class Main
             Case 1 : zapisz_plik()
             Case 2
                 If File.FileName = "" Then Exit Sub
+                Dim plik As String = IO.Path.Combine(File.Path, File.FileName)
                 If MsgBox(tekst(105) & Chr(10) & File.FileName, MsgBoxStyle.YesNo, " LCD") = MsgBoxResult.Yes Then
-                    Kill(IO.Path.Combine(File.Path, File.FileName))
+                    IO.File.Delete(plik)
                     File.Refresh()
                     lblFileFound.Text = File.Items.Count & " " & language.tekst(11)
                 End If
@@ -152,6 +153,7 @@ Partial Public Class Main
                 ile = 0
                 matrix.picRAM(0).Visible = True
                 matrix.lblRAM(0).Visible = True
+                matrix.remember0()
             Case 5 : TSbtnOdejmij_Click(sender, e)
             Case 6 : TSbtnDodaj_Click(sender, e)
             Case 7 : TSbtnWLewo_Click(sender, e)

@@ -1076,7 +1076,7 @@ Public Class matryca
             ElseIf LCase(Left(dtrumien, 10)) = "const char" Then
                 n = InStr(dtrumien, "{")
                 dtrumien = Trim(Mid(dtrumien, n + 1))
-            ElseIf LCase(Left(dtrumien, 4)) = "font" Then
+            ElseIf LCase(Left(dtrumien, 4)) = "font" And InStr(dtrumien, "(") > 0 Then
                 n = InStr(dtrumien, "(")
                 dtrumien = Trim(Mid(dtrumien, n + 1))
             Else
@@ -1089,9 +1089,9 @@ Public Class matryca
             For xx = 0 To 7 ' uzupełnianie do 7
                 n = InStr(dtrumien, ",") ' pozycja przecinka
                 If n = 0 Then n = Len(dtrumien) + 1
-                dtrumien2 = Left(dtrumien, n - 1) ' następne tablice
-                ' Val reads decimal and stops at the first non-digit, so a trailing "}" or ")" is
-                ' tolerated. Prefixed values get overwritten below.
+                ' A trailing "}" or ")" (and ";") of the last value is cut off, so prefixed values
+                ' parse too. Prefixed values get overwritten below.
+                dtrumien2 = Left(dtrumien, n - 1).TrimEnd(";"c, "}"c, ")"c, " "c) ' następne tablice
                 znaki(bbb, xx) = Val(dtrumien2) ' wpisanie pierwszej tablicy
                 ' "$" and "0x" parse as hex, "0b" as binary. These prefix checks are
                 ' case-sensitive.

@@ -1,5 +1,5 @@
-Imports System.Reflection
-Imports System.Threading
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>Uruchamia program jego własnym startem (Main i jego Load) na osobnym wątku okien.</summary>
 Public Class Program
@@ -52,6 +52,12 @@ Public Class Program
         zdarzenie(kontrolka, "MouseDown", New MouseEventArgs(przycisk, 1, 2, 2, 0))
     End Sub
 
+    ''' <summary>Nowy zestaw klatek bez pytań: jedna pusta klatka 0, wybrana.</summary>
+    Public Shared Sub nowy_zestaw()
+        W(Sub() zmiany_grafiki = False)
+        wciśnij(okno.TGm4)
+    End Sub
+
     ''' <summary>Prywatne pole lub metoda obiektu.</summary>
     Public Shared Function pole(ByVal o As Object, ByVal nazwa As String) As Object
         Return o.GetType().GetField(nazwa, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(o)
@@ -65,13 +71,15 @@ Public Class Program
 
     ''' <summary>Czeka na okno komunikatu, zwraca jego tekst i zamyka je przyciskiem o tekście przycisk.</summary>
     Public Shared Function komunikat(ByVal akcja As Action, Optional ByVal przycisk As String = "OK") As String
-        okno.BeginInvoke(akcja)
+        Dim wynik = okno.BeginInvoke(akcja)
         For i = 1 To 200
             Thread.Sleep(50)
             Dim tekst As String = W(Function()
                                         For Each f As Form In Application.OpenForms
                                             If f.Modal Then
-                                                Dim t = String.Join(" ", f.Controls.Cast(Of Control).Select(Function(c) c.Text))
+                                                ' tekst okna komunikatu Mono jest w polach formularza, nie w etykietach
+                                                Dim pola = f.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Instance).Where(Function(p) p.FieldType Is GetType(String))
+                                                Dim t = String.Join(" ", pola.Select(Function(p) CStr(p.GetValue(f))).Concat(f.Controls.Cast(Of Control).Select(Function(c) c.Text)))
                                                 For Each b In f.Controls.OfType(Of Button)()
                                                     If b.Text.Replace("&", "") = przycisk Then b.PerformClick()
                                                 Next
@@ -80,7 +88,11 @@ Public Class Program
                                         Next
                                         Return Nothing
                                     End Function)
-            If tekst IsNot Nothing Then W(Sub() Application.DoEvents()) : Return tekst
+            If tekst IsNot Nothing Then
+                wynik.AsyncWaitHandle.WaitOne(10000)
+                If błąd IsNot Nothing Then Throw New Exception("akcja", błąd)
+                Return tekst
+            End If
         Next
         Return Nothing
     End Function
