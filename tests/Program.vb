@@ -13,7 +13,10 @@ Public Class Program
                     wątek = New Thread(Sub()
                                            Dim f = Global.LCD.My.MyProject.Forms.Main
                                            główne = f
-                                           AddHandler f.Shown, Sub() gotowy.Set()
+                                           AddHandler f.Shown, Sub()
+                                                                   stan_startu = String.Join("|", f.TabControl.SelectedTab.Name, f.panRAM.Controls.OfType(Of PictureBox).Count(Function(p) p.Visible), index)
+                                                                   gotowy.Set()
+                                                               End Sub
                                            AddHandler Application.ThreadException, Sub(o, e)
                                                                                    błąd = e.Exception
                                                                                    gotowy.Set()
@@ -24,6 +27,10 @@ Public Class Program
                     wątek.IsBackground = True
                     wątek.Start()
                     gotowy.WaitOne(120000)
+                    ' ostatni projekt (chkPamięć) otwiera się sam po starcie
+                    Do While główne.Invoke(Function() główne.timWczytajLCT.Enabled)
+                        Thread.Sleep(50)
+                    Loop
                 End If
                 If błąd IsNot Nothing Then Throw New Exception("start", błąd)
             End SyncLock
@@ -33,6 +40,8 @@ Public Class Program
     Private Shared wątek As Thread
     Private Shared błąd As Exception
     Private Shared główne As Main
+    ''' <summary>Karta, liczba widocznych klatek i wybrana klatka zaraz po starcie.</summary>
+    Public Shared stan_startu As String
 
     ''' <summary>Wykonuje kod na wątku okien.</summary>
     Public Shared Function W(Of T)(ByVal f As Func(Of T)) As T
