@@ -50,12 +50,13 @@ Module baza
         Return odp
     End Function
 
+    ''' <summary>Adres dla programu pulpitu, który otwiera adresy (xdg-open).</summary>
     Public Sub www(ByVal url As String)
-        Process.Start(url)
+        Process.Start("xdg-open", """" & url & """")
     End Sub
 
     Public Sub mail(ByVal adres_ As String, ByVal temat As String, ByVal treść As String)
-        Process.Start("mailto:" & adres_ & "?subject=" & Uri.EscapeDataString(temat) & "&body=" & Uri.EscapeDataString(treść))
+        www("mailto:" & adres_ & "?subject=" & Uri.EscapeDataString(temat) & "&body=" & Uri.EscapeDataString(treść))
     End Sub
 
     Public Sub PROGRESS()
