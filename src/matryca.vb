@@ -25,7 +25,7 @@ Public Class matryca
     Private Sub picFontRAM_DragEnter(ByVal sender As Object, _
     ByVal e As System.Windows.Forms.DragEventArgs) _
     Handles picFont.DragEnter
-        If e.Data.GetDataPresent(DataFormats.Bitmap) Then
+        If e.Data.GetDataPresent(GetType(Bitmap)) Then
             ' Allow data of this format to be dragged here
             e.Effect = DragDropEffects.Copy
         Else

@@ -85,6 +85,9 @@ Public Class ProjektTests
         Program.zdarzenie(o.TPm3, "Click")
         Assert.Equal({"dd{80,41}", "dd{80,42}"}, Program.W(Function() {S(0), S(1)}))
         Assert.True(Program.W(Function() o.chkSave.Checked))
+        ' przeciągnięcie wpisu na wpis 7
+        Program.zdarzenie(Program.matrix.picTXT(7), "DragDrop", New DragEventArgs(New DataObject(DataFormats.Text, "dd{80,45}"), 0, 0, 0, DragDropEffects.Copy, DragDropEffects.Copy))
+        Assert.Equal({"dd{80,45}", "7"}, Program.W(Function() {S(7), CStr(indexE)}))
         ' prawy przycisk wkleja wpis wzięty ostatnio
         Program.W(Sub() S_ = "dd{80,44}")
         Program.wciśnij(Program.matrix.picTXT(5), MouseButtons.Right)
