@@ -24,19 +24,13 @@ Public Class make
     End Sub
 End Class
 
-''' <summary>Wspólna podstawa okien LCD: tblLCD na komórki i tabele adresów/kodów linii.</summary>
-Public Class oknoLCD
+''' <summary>Wspólna podstawa okien LCD: tblLCD na komórki i tabele adresów/kodów każdej linii.</summary>
+Public MustInherit Class oknoLCD
     Inherits Form
     Public tblLCD As New TableLayoutPanel With {.AutoSize = True, .Padding = New Padding(6)}
-    Private kolumny As Integer
-    Private panel As New FlowLayoutPanel With {.FlowDirection = FlowDirection.TopDown, .AutoSize = True, .WrapContents = False, .Dock = DockStyle.Fill}
-
-    Public Sub New()
-        Me.New(16, 1)
-    End Sub
+    Public tblDDRAM_1a, tblDDRAM_1, tblDDRAM_2a, tblDDRAM_2, tblDDRAM_3a, tblDDRAM_3, tblDDRAM_4a, tblDDRAM_4 As TableLayoutPanel
 
     Protected Sub New(ByVal kolumny As Integer, ByVal linie As Integer)
-        Me.kolumny = kolumny
         Text = " LCD " & linie & "x" & kolumny
         FormBorderStyle = FormBorderStyle.FixedToolWindow
         ShowInTaskbar = False
@@ -45,15 +39,18 @@ Public Class oknoLCD
         StartPosition = FormStartPosition.Manual
         tblLCD.ColumnCount = kolumny + 2
         tblLCD.RowCount = linie + 2
+        Dim panel As New FlowLayoutPanel With {.FlowDirection = FlowDirection.TopDown, .AutoSize = True, .WrapContents = False, .Dock = DockStyle.Fill}
         Controls.Add(panel)
         panel.Controls.Add(tblLCD)
+        ' dla każdej linii: tabela adresów (…a) i tabela kodów
+        Dim tabele(7) As TableLayoutPanel
+        For t = 0 To linie * 2 - 1
+            tabele(t) = New TableLayoutPanel With {.ColumnCount = kolumny, .RowCount = 1, .AutoSize = True, .Margin = New Padding(7, 0, 0, 0)}
+            panel.Controls.Add(tabele(t))
+        Next
+        tblDDRAM_1a = tabele(0) : tblDDRAM_1 = tabele(1) : tblDDRAM_2a = tabele(2) : tblDDRAM_2 = tabele(3)
+        tblDDRAM_3a = tabele(4) : tblDDRAM_3 = tabele(5) : tblDDRAM_4a = tabele(6) : tblDDRAM_4 = tabele(7)
     End Sub
-
-    ''' <summary>Nowa tabela jednej linii (adresy albo kody).</summary>
-    Protected Function tabela() As TableLayoutPanel
-        tabela = New TableLayoutPanel With {.ColumnCount = kolumny, .RowCount = 1, .AutoSize = True, .Margin = New Padding(7, 0, 0, 0)}
-        panel.Controls.Add(tabela)
-    End Function
 
     ' Zamknięcie tylko chowa okno, by domyślna instancja trzymała komórki.
     Protected Overrides Sub OnFormClosing(ByVal e As FormClosingEventArgs)
@@ -64,37 +61,43 @@ End Class
 
 Public Class _1x16
     Inherits oknoLCD
-    Public tblDDRAM_1a, tblDDRAM_1 As TableLayoutPanel
     Public Sub New()
         MyBase.New(16, 1)
-        tblDDRAM_1a = tabela() : tblDDRAM_1 = tabela()
     End Sub
 End Class
 
 Public Class _1x20
     Inherits oknoLCD
-    Public tblDDRAM_1a, tblDDRAM_1 As TableLayoutPanel
     Public Sub New()
         MyBase.New(20, 1)
-        tblDDRAM_1a = tabela() : tblDDRAM_1 = tabela()
     End Sub
 End Class
 
 Public Class _2x8
     Inherits oknoLCD
-    Public tblDDRAM_1a, tblDDRAM_1, tblDDRAM_2a, tblDDRAM_2 As TableLayoutPanel
     Public Sub New()
         MyBase.New(8, 2)
-        tblDDRAM_1a = tabela() : tblDDRAM_1 = tabela() : tblDDRAM_2a = tabela() : tblDDRAM_2 = tabela()
     End Sub
 End Class
 
 Public Class _2x16
     Inherits oknoLCD
-    Public tblDDRAM_1a, tblDDRAM_1, tblDDRAM_2a, tblDDRAM_2 As TableLayoutPanel
     Public Sub New()
         MyBase.New(16, 2)
-        tblDDRAM_1a = tabela() : tblDDRAM_1 = tabela() : tblDDRAM_2a = tabela() : tblDDRAM_2 = tabela()
+    End Sub
+End Class
+
+Public Class _4x16
+    Inherits oknoLCD
+    Public Sub New()
+        MyBase.New(16, 4)
+    End Sub
+End Class
+
+Public Class _4x20
+    Inherits oknoLCD
+    Public Sub New()
+        MyBase.New(20, 4)
     End Sub
 End Class
 
@@ -103,7 +106,7 @@ Public Class _2x20
     Public tblDDRAM2x20_1a, tblDDRAM2x20_1, tblDDRAM2x20_2a, tblDDRAM2x20_2 As TableLayoutPanel
     Public Sub New()
         MyBase.New(20, 2)
-        tblDDRAM2x20_1a = tabela() : tblDDRAM2x20_1 = tabela() : tblDDRAM2x20_2a = tabela() : tblDDRAM2x20_2 = tabela()
+        tblDDRAM2x20_1a = tblDDRAM_1a : tblDDRAM2x20_1 = tblDDRAM_1 : tblDDRAM2x20_2a = tblDDRAM_2a : tblDDRAM2x20_2 = tblDDRAM_2
     End Sub
 End Class
 
@@ -112,26 +115,6 @@ Public Class _2x40
     Public tblDDRAM2x40_1a, tblDDRAM2x40_1, tblDDRAM2x40_2a, tblDDRAM2x40_2 As TableLayoutPanel
     Public Sub New()
         MyBase.New(40, 2)
-        tblDDRAM2x40_1a = tabela() : tblDDRAM2x40_1 = tabela() : tblDDRAM2x40_2a = tabela() : tblDDRAM2x40_2 = tabela()
-    End Sub
-End Class
-
-Public Class _4x16
-    Inherits oknoLCD
-    Public tblDDRAM_1a, tblDDRAM_1, tblDDRAM_2a, tblDDRAM_2, tblDDRAM_3a, tblDDRAM_3, tblDDRAM_4a, tblDDRAM_4 As TableLayoutPanel
-    Public Sub New()
-        MyBase.New(16, 4)
-        tblDDRAM_1a = tabela() : tblDDRAM_1 = tabela() : tblDDRAM_2a = tabela() : tblDDRAM_2 = tabela()
-        tblDDRAM_3a = tabela() : tblDDRAM_3 = tabela() : tblDDRAM_4a = tabela() : tblDDRAM_4 = tabela()
-    End Sub
-End Class
-
-Public Class _4x20
-    Inherits oknoLCD
-    Public tblDDRAM_1a, tblDDRAM_1, tblDDRAM_2a, tblDDRAM_2, tblDDRAM_3a, tblDDRAM_3, tblDDRAM_4a, tblDDRAM_4 As TableLayoutPanel
-    Public Sub New()
-        MyBase.New(20, 4)
-        tblDDRAM_1a = tabela() : tblDDRAM_1 = tabela() : tblDDRAM_2a = tabela() : tblDDRAM_2 = tabela()
-        tblDDRAM_3a = tabela() : tblDDRAM_3 = tabela() : tblDDRAM_4a = tabela() : tblDDRAM_4 = tabela()
+        tblDDRAM2x40_1a = tblDDRAM_1a : tblDDRAM2x40_1 = tblDDRAM_1 : tblDDRAM2x40_2a = tblDDRAM_2a : tblDDRAM2x40_2 = tblDDRAM_2
     End Sub
 End Class
