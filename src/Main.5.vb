@@ -29,18 +29,22 @@ Partial Public Class Main
     Private Sub wczytaj_plik()
         Dim plik As Integer
         On Error Resume Next
+        Dim nazwa As String = File.FileName
         czy_zapisać_lcd()
         ' A rezultat of 2 after czy_zapisać_lcd stops the load while the current frames are still
         ' untouched.
         If rezultat = 2 Then Exit Sub
+        ' zapisz_plik (po odpowiedzi Tak) zaznacza plik zapisany: zaznaczenie wraca na plik
+        ' kliknięty, a ponowne wywołanie go wczytuje.
+        If File.FileName <> nazwa Then File.SelectedItem = nazwa : Exit Sub
         If File.FileName = "" Then Exit Sub
-        adres = File.Path & "\" & File.FileName
         ' Files are read as fixed 11-byte records. Any other size is refused here, before the
-        ' current frames are cleared.
-        If FileLen(adres) Mod 11 <> 0 Then
+        ' current frames are cleared and before the file becomes adres.
+        If FileLen(File.Path & "\" & File.FileName) Mod 11 <> 0 Then
             MsgBox(tekst(106))
             Exit Sub 'rozmiar pliku niewłaściwy
         End If
+        adres = File.Path & "\" & File.FileName
         memoryBlokada = True
         Me.Cursor = Cursors.WaitCursor
         matrix.wyczyść_()
@@ -96,7 +100,9 @@ Partial Public Class Main
         Me.Cursor = Cursors.WaitCursor
         plik = FreeFile()
         ' The record length matches the one used by wczytaj_plik, so frame index is written to
-        ' record index + 1 and the file reloads in the same order.
+        ' record index + 1 and the file reloads in the same order. Random mode never shortens a
+        ' file, so the old one goes first and exactly frames 0..ile stay.
+        IO.File.Delete(adres)
         FileOpen(plik, adres, OpenMode.Random, , , Len(klatka))
         For index = 0 To ile
             FontNaBajty(bajt, matrix.picRAM(index).Image)
@@ -246,6 +252,7 @@ ByVal e As System.Windows.Forms.MouseEventArgs) Handles TPg0.MouseDown
         If ile > 31 Then ile = 31
         matrix.picRAM(ile).Visible = True
         matrix.lblRAM(ile).Visible = True
+        zmiany_grafiki = True
     End Sub
 
 
@@ -257,6 +264,7 @@ ByVal e As System.Windows.Forms.MouseEventArgs) Handles TPg0.MouseDown
         ile -= 1
         ' After the decrement, ile + 1 is the frame just removed.
         matrix.picRAM(ile + 1).Visible = False : matrix.lblRAM(ile + 1).Visible = False
+        zmiany_grafiki = True
     End Sub
 
     Private Sub TSbtnWLewo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)

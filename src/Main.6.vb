@@ -231,6 +231,7 @@ Partial Public Class Main
         End If
 
         zmianaCLR = False
+        chkSave.Checked = True
 
         matrix.oznacz_TXT(indexE)
 

@@ -47,6 +47,8 @@ Partial Public Class Main
 
     Private Sub Main_FormClosing(ByVal sender As Object, ByVal e As FormClosingEventArgs) Handles Me.FormClosing
         baza.koniec = True
+        ' Bez chkPamięć ostatni projekt jest zapominany i nie otwiera się przy następnym starcie.
+        If Not chkPamięć.Checked Then My.Settings.ostatni_projekt = ""
     End Sub
 
     Private Sub Main_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles Me.MouseDown
@@ -90,7 +92,8 @@ Partial Public Class Main
             TPm1.MouseEnter, TPm10.MouseEnter, TPm5.MouseEnter, TPg0.Enter, TPg1.MouseEnter, TPg2.MouseEnter, TPg3.MouseEnter, TPg4.MouseEnter, TPg5.MouseEnter,
             TPc0.MouseEnter, TPc1.MouseEnter, TPc2.MouseEnter, TPc3.MouseEnter, TPc4.MouseEnter, TPc5.MouseEnter, TPc6.MouseEnter, TPc7.MouseEnter,
             TPe0.MouseEnter, TPe1.MouseEnter, TPe2.MouseEnter, TPe3.MouseEnter, TPe4.MouseEnter, TPe5.MouseEnter, TPe6.MouseEnter, TPe7.MouseEnter
-        If TypeOf sender Is PictureBox Then sender.Size = New Size(20, 20)
+        ' Rosną tylko obrazki 16x16 (TGm, TPm1, TPm10); pozostałe zachowują swój rozmiar.
+        If TypeOf sender Is PictureBox AndAlso sender.Name Like "T[GP]m*" Then sender.Size = New Size(20, 20)
         lblStatus.Text = tekst(podpowiedź(sender.Name))
     End Sub
 
@@ -99,7 +102,7 @@ Partial Public Class Main
             TPm1.MouseLeave, TPg0.Leave, TPg1.MouseLeave, TPg2.MouseLeave, TPg3.MouseLeave, TPg4.MouseLeave, TPg5.MouseLeave,
             TPc0.MouseLeave, TPc1.MouseLeave, TPc2.MouseLeave, TPc3.MouseLeave, TPc4.MouseLeave, TPc5.MouseLeave, TPc6.MouseLeave, TPc7.MouseLeave,
             TPe0.MouseLeave, TPe1.MouseLeave, TPe2.MouseLeave, TPe3.MouseLeave, TPe4.MouseLeave, TPe5.MouseLeave, TPe6.MouseLeave, TPe7.MouseLeave
-        If TypeOf sender Is PictureBox Then sender.Size = New Size(16, 16)
+        If TypeOf sender Is PictureBox AndAlso sender.Name Like "T[GP]m*" Then sender.Size = New Size(16, 16)
         lblStatus.Text = ""
     End Sub
 
@@ -115,7 +118,6 @@ Partial Public Class Main
 #Region " Edytor: TEe i TGm "
     Private Sub TEe_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles TEe0.MouseDown, TEe1.MouseDown, TEe2.MouseDown, TEe3.MouseDown, TEe4.MouseDown, TEe5.MouseDown, TEe6.MouseDown
         pik()
-        sender.Size = New Size(16, 16)
         klawisz = Val(Mid(sender.name, 4))
         If klawisz >= 1 And klawisz <= 4 Then memoryBlokada = False
         Select Case klawisz

@@ -43,7 +43,8 @@ Namespace Microsoft.VisualBasic.Compatibility.VB6
             End Get
         End Property
 
-        Public Overrides Sub Refresh()
+        ' Shadows: Mono woła Control.Refresh sam (np. przy oknie komunikatu); to nie może gubić zaznaczenia.
+        Public Shadows Sub Refresh()
             Items.Clear()
             If IO.Directory.Exists(_path) Then
                 For Each wzorzec In _pattern.Split(";"c)

@@ -203,4 +203,24 @@ Public Class ProjektTests
         Assert.Equal({"3", "1", "1/3"}, Program.W(Function() {ile_CG(3).ToString, poz_CG(3).ToString, C(3)}))
         Assert.Equal({&HB, &H1F, &H11}, Program.W(Function() {CInt(CG(3, 0, 10)), CInt(CG(3, 1, 0)), CInt(CG(3, 2, 0))}))
     End Sub
+
+    <Fact>
+    Public Sub CLR_zmienia_projekt_a_bez_chkPamięć_ostatni_projekt_jest_zapominany()
+        Dim plik = projekt("2x16", "0" & vbTab & "dd{80,41}" & vbTab)
+        Program.W(Sub() o.TPm8.Checked = True)
+        Program.zdarzenie(o.TPm8, "MouseClick", New MouseEventArgs(MouseButtons.Left, 1, 2, 2, 0))
+        Assert.True(Program.W(Function() o.chkSave.Checked))
+        ' zamknięcie programu: z chkPamięć projekt zostaje, bez niej jest zapominany
+        Dim zamknij = Sub() Program.zdarzenie(o, "FormClosing", New FormClosingEventArgs(CloseReason.UserClosing, False))
+        zamknij()
+        Assert.Equal(plik, Program.W(Function() Global.LCD.My.MySettings.Default.ostatni_projekt))
+        Program.W(Sub() o.chkPamięć.Checked = False)
+        zamknij()
+        Assert.Equal("", Program.W(Function() Global.LCD.My.MySettings.Default.ostatni_projekt))
+        Program.W(Sub()
+                      o.chkPamięć.Checked = True
+                      o.chkSave.Checked = False
+                      baza.koniec = False
+                  End Sub)
+    End Sub
 End Class

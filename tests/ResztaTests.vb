@@ -47,10 +47,10 @@ Public Class ResztaTests
 
     <Fact>
     Public Sub Pasek_stanu_i_podpowiedzi()
-        Program.zdarzenie(o.TEe1, "MouseEnter")
-        Assert.Equal({tekst(201), "20"}, Program.W(Function() {o.lblStatus.Text, o.TEe1.Width.ToString}))
-        Program.zdarzenie(o.TEe1, "MouseLeave")
-        Assert.Equal({"", "16"}, Program.W(Function() {o.lblStatus.Text, o.TEe1.Width.ToString}))
+        Program.zdarzenie(o.TGm1, "MouseEnter")
+        Assert.Equal({tekst(211), "20"}, Program.W(Function() {o.lblStatus.Text, o.TGm1.Width.ToString}))
+        Program.zdarzenie(o.TGm1, "MouseLeave")
+        Assert.Equal({"", "16"}, Program.W(Function() {o.lblStatus.Text, o.TGm1.Width.ToString}))
         Program.zdarzenie(o.TGm0, "MouseEnter")
         Assert.Equal(tekst(210), Program.W(Function() o.lblStatus.Text))
         Program.zdarzenie(o.MenuCPU, "MouseEnter")
