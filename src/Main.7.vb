@@ -247,7 +247,7 @@ Partial Public Class Main
     ''' <summary>Linia 1 = format(); potem n TAB S(n) TAB S_CG(n) dla każdego niepustego wpisu.</summary>
     Public Sub zapisz_projekt()
         If plik_S = "" Then zapisz_projekt_jako() : Exit Sub
-        If edycjaLCD Or edycjaCG Then LCDnaS()
+        If edycjaLCD Or edycjaCG Then LCDnaS() : matrix.oznacz_TXT(indexE)
         Dim linie As New List(Of String) From {format()}
         For n = 0 To 255
             If S(n) <> "" Then linie.Add(n & vbTab & S(n) & vbTab & S_CG(n))

@@ -52,6 +52,12 @@ Public MustInherit Class oknoLCD
         tblDDRAM_3a = tabele(4) : tblDDRAM_3 = tabele(5) : tblDDRAM_4a = tabele(6) : tblDDRAM_4 = tabele(7)
     End Sub
 
+    ' Znak 20h..FFh wpisany przy włączonym kursorze trafia do komórki kursora.
+    Protected Overrides Sub OnKeyPress(ByVal e As KeyPressEventArgs)
+        If baza.kursor AndAlso AscW(e.KeyChar) >= 32 AndAlso AscW(e.KeyChar) <= 255 Then symulatorCG.wpisz(AscW(e.KeyChar))
+        MyBase.OnKeyPress(e)
+    End Sub
+
     ' Zamknięcie tylko chowa okno, by domyślna instancja trzymała komórki.
     Protected Overrides Sub OnFormClosing(ByVal e As FormClosingEventArgs)
         If e.CloseReason = CloseReason.UserClosing Then e.Cancel = True : Hide()

@@ -4,6 +4,7 @@ Module symulatorCG
     Public picCGRAM(7) As PictureBox, lblCG(7) As Label
     Public fontTEMP As New Bitmap(15, 24)
     Public CG(7, 31, 10) As Byte, ile_CG(7) As Byte, poz_CG(7) As Byte, edycjaCG As Boolean
+    Public kursor_poz As Integer
 #End Region
 
 #Region " Tworzenie komórek LCD i CG RAM "
@@ -14,10 +15,12 @@ Module symulatorCG
             lbl_LCD(i) = New Label With {.Size = New Size(17, 12), .Margin = New Padding(0), .Font = New Font("Arial", 6), .Text = "20"}
             lblAdres(i) = New Label With {.Size = New Size(17, 12), .Margin = New Padding(0), .Font = New Font("Arial", 6), .ForeColor = Color.Gray,
                                           .Text = (If(i < 40, 128, 152) + i).ToString("X2")}
+            AddHandler pic_LCD(i).MouseDown, AddressOf LCD_MouseDown
         Next
         For j = 0 To 7
             picCGRAM(j) = New PictureBox With {.Size = New Size(15, 24), .Image = New Bitmap(15, 24), .Name = j.ToString, .Anchor = AnchorStyles.None}
             Main.TpanCGRAM.Controls.Add(picCGRAM(j), j, 0)
+            AddHandler picCGRAM(j).MouseDown, AddressOf CGRAM_MouseDown
             lblCG(j) = New Label With {.AutoSize = False, .Dock = DockStyle.Fill, .Font = New Font("Arial", 6), .TextAlign = ContentAlignment.MiddleCenter, .Margin = New Padding(0)}
             Main.tpanCG_wsk.Controls.Add(lblCG(j), j, 0)
         Next
@@ -121,8 +124,44 @@ Module symulatorCG
 #End Region
 
 #Region " Kursor, generator, przesuwanie "
+    ''' <summary>Lewy klik na komórce LCD włącza w niej kursor (komórka w ramce).</summary>
+    Private Sub LCD_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs)
+        If e.Button <> MouseButtons.Left Then Exit Sub
+        Main.zakończ()
+        kursor_on(CInt(sender.Name))
+    End Sub
+
+    ''' <summary>Klik na znaku CG RAM przy włączonym kursorze wpisuje jego kod.</summary>
+    Private Sub CGRAM_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs)
+        If baza.kursor Then wpisz(CInt(sender.Name))
+    End Sub
+
+    ''' <summary>Kod 0..7 (znak CG, bieżąca klatka) lub 20h..FFh (ROM) w komórce kursora; kursor idzie dalej (0..79 w kółko).</summary>
+    Sub wpisz(ByVal kod As Integer)
+        Dim i As Integer = kursor_poz
+        If kod < 8 Then
+            FontNaBajty(bajt, picCGRAM(kod).Image)
+            BajtyNaFont(pic_LCD(i).Image)
+            pic_LCD(i).Image = pic_LCD(i).Image
+        Else
+            Copy_bitmap(pic_LCD(i), ROM.picROM(kod - 32).Image)
+        End If
+        L(i) = kod.ToString("X2") : lbl_LCD(i).Text = L(i)
+        edycjaLCD = True
+        Main.chkSave.Checked = True
+        kursor_on((i + 1) Mod 80)
+    End Sub
+
+    Private Sub kursor_on(ByVal i As Integer)
+        kursor_off()
+        kursor_poz = i
+        pic_LCD(i).BorderStyle = BorderStyle.FixedSingle
+        baza.kursor = True
+    End Sub
+
     Sub kursor_off()
         baza.kursor = False
+        pic_LCD(kursor_poz).BorderStyle = BorderStyle.None
     End Sub
 
     ''' <summary>Włącza lub wyłącza timer z okresem TPg0 w ms; okres niedodatni odrzuca.</summary>

@@ -61,6 +61,16 @@ Public Class Program
         zdarzenie(kontrolka, "MouseDown", New MouseEventArgs(przycisk, 1, 2, 2, 0))
     End Sub
 
+    ''' <summary>Lewy klik wpisu: picT zaczyna przeciąganie, które w Mono kończy dopiero puszczenie przycisku (WM_LBUTTONUP w kolejce okien).</summary>
+    Public Shared Sub kliknij_wpis(ByVal wpis As PictureBox)
+        Dim swf = GetType(Control).Assembly
+        Dim msg = swf.GetType("System.Windows.Forms.Msg")
+        Dim uchwyt = W(Function() wpis.Handle)
+        Dim wynik = okno.BeginInvoke(Sub() wpis.GetType().GetMethod("OnMouseDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(wpis, {New MouseEventArgs(MouseButtons.Left, 1, 2, 2, 0)}))
+        swf.GetType("System.Windows.Forms.XplatUI").GetMethod("PostMessage", BindingFlags.NonPublic Or BindingFlags.Static, Nothing, {GetType(IntPtr), msg, GetType(IntPtr), GetType(IntPtr)}, Nothing).Invoke(Nothing, {uchwyt, [Enum].ToObject(msg, &H202), IntPtr.Zero, IntPtr.Zero})
+        Assert.True(wynik.AsyncWaitHandle.WaitOne(10000))
+    End Sub
+
     ''' <summary>Nowy zestaw klatek bez pytań: jedna pusta klatka 0, wybrana.</summary>
     Public Shared Sub nowy_zestaw()
         W(Sub() zmiany_grafiki = False)

@@ -129,6 +129,35 @@ Public Class ProjektTests
     End Sub
 
     <Fact>
+    Public Sub Kursor_na_LCD_wpisuje_tekst_i_znak_CG_a_inny_wpis_je_zapisuje()
+        projekt("2x16")
+        Program.nowy_zestaw()
+        Program.W(Sub() Program.matrix.Kliknij(New Point(5, 5)))
+        karta(o.TabPage3Projekt)
+        Program.wciśnij(o.TPe0)
+        Program.wciśnij(pic_LCD(0))
+        For Each znak In "Hi" & ChrW(8) & ChrW(&H105)
+            Program.zdarzenie(okno2x16(), "KeyPress", New KeyPressEventArgs(znak))
+        Next
+        Program.wciśnij(pic_LCD(40))
+        Program.wciśnij(picCGRAM(0))
+        Assert.Equal({"48,69,20", "00,20", "True"}, {kody(0, 3), kody(40, 2), Program.W(Function() o.chkSave.Checked.ToString)})
+        Program.kliknij_wpis(Program.matrix.picTXT(1))
+        Assert.Equal({"dd{80,48,69,0F,C0,00}", "c0{10,00,00,00,00,00,00,00,00,00,00} "}, Program.W(Function() {S(0), S_CG(0)}))
+        Assert.False(Program.W(Function() baza.kursor))
+        Program.kliknij_wpis(Program.matrix.picTXT(0))
+        Assert.Equal({"48,69,20", "00"}, {kody(0, 3), kody(40, 1)})
+        ' kursor z komórki 79 wraca do 0; bez kursora klik CG RAM nic nie wpisuje
+        Program.wciśnij(pic_LCD(79))
+        Program.zdarzenie(okno2x16(), "KeyPress", New KeyPressEventArgs("A"c))
+        Program.zdarzenie(okno2x16(), "KeyPress", New KeyPressEventArgs("B"c))
+        Program.W(Sub() kursor_off())
+        Program.wciśnij(picCGRAM(0))
+        Assert.Equal({"42,69", "41"}, {kody(0, 2), kody(79, 1)})
+        karta(o.TabPage2Edytor)
+    End Sub
+
+    <Fact>
     Public Sub CLR_przełącza_postać_z_0F()
         projekt("2x16", "0" & vbTab & "dd{80,41}" & vbTab)
         Program.W(Sub() o.TPm8.Checked = True)
