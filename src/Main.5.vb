@@ -118,6 +118,9 @@ Partial Public Class Main
         Next index
         FileClose(plik)
         Me.Cursor = Cursors.Default
+        ' A write error is shown and the changes stay unsaved; rezultat = 2 stops the load or the
+        ' new set that asked for this save.
+        If Err.Number <> 0 Then MsgBox(tekst(108)) : rezultat = MsgBoxResult.Cancel : Exit Sub
         zmiany_grafiki = False
         File.Refresh()
         File.SelectedItem = Me.Name
