@@ -38,9 +38,9 @@ Partial Public Class Main
         ' kliknięty, a ponowne wywołanie go wczytuje.
         If File.FileName <> nazwa Then File.SelectedItem = nazwa : Exit Sub
         If File.FileName = "" Then Exit Sub
-        ' Files are read as fixed 11-byte records. Any other size is refused here, before the
-        ' current frames are cleared and before the file becomes adres.
-        If FileLen(File.Path & "\" & File.FileName) Mod 11 <> 0 Then
+        ' Files are read as fixed 11-byte records. An empty file or any other size is refused here,
+        ' before the current frames are cleared and before the file becomes adres.
+        If FileLen(File.Path & "\" & File.FileName) Mod 11 <> 0 Or FileLen(File.Path & "\" & File.FileName) = 0 Then
             MsgBox(tekst(106))
             Exit Sub 'rozmiar pliku niewłaściwy
         End If
@@ -68,6 +68,8 @@ Partial Public Class Main
             matrix.Copy_bitmap(matrix.picRAM(index), matrix.fontTEMP)
         Next index
         FileClose(plik)
+        ' A read error is shown: the frames did not all come from the file.
+        If Err.Number <> 0 Then MsgBox(tekst(109))
         For index = 0 To ile
             matrix.picRAM(index).Visible = True
             matrix.lblRAM(index).Visible = True
@@ -390,6 +392,7 @@ ByVal e As System.Windows.Forms.MouseEventArgs) Handles TPg0.MouseDown
         For index As Integer = 1 To 4
             okno.DrawLine(pen, index * 10, 0, index * 10, 40)
         Next index
+        okno.Dispose() : pen.Dispose()
         okno = picKolor1.CreateGraphics
         pen = New Pen(picKolor2.BackColor)
         ' Unlike picKolor0, this grid also draws a line at y = 0.
@@ -399,6 +402,7 @@ ByVal e As System.Windows.Forms.MouseEventArgs) Handles TPg0.MouseDown
         For index As Integer = 1 To 4
             okno.DrawLine(pen, index * 10, 0, index * 10, 40)
         Next index
+        okno.Dispose() : pen.Dispose()
         okno = picKolor3.CreateGraphics
         pen = New Pen(Me.BackColor)
         ' The top-right and bottom-left 20-px corners of picKolor3 are painted over in the form's
@@ -410,6 +414,7 @@ ByVal e As System.Windows.Forms.MouseEventArgs) Handles TPg0.MouseDown
             okno.DrawLine(pen, -1, picKolor3.Size.Height - 20 + index, index, picKolor3.Size.Height - 20 + index)
         Next index
         okno.DrawLine(pen, picKolor3.Size.Width - 20, picKolor3.Size.Height - 20, picKolor3.Size.Width, picKolor3.Size.Height)
+        okno.Dispose() : pen.Dispose()
     End Sub
 
     Private Sub timKolory_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles timKolory.Tick

@@ -310,9 +310,11 @@ Public Class matryca
                     ' 23-pixel squares on a 25-pixel pitch leave 2-pixel gaps. Five by eight cells
                     ' cover 125 by 200 pixels.
                     g.FillRectangle(b, New Rectangle(p, New Size(23, 23)))
+                    b.Dispose()
                 Else
                     Dim b As New SolidBrush(Main.picK1.BackColor)
                     g.FillRectangle(b, New Rectangle(p, New Size(23, 23)))
+                    b.Dispose()
                 End If
             Next
         Next
@@ -340,6 +342,7 @@ Public Class matryca
         g.DrawLine(pen, 74, 198, 86, 210)
         g.DrawLine(pen, 99, 198, 111, 210)
         g.DrawLine(pen, 123, 198, 135, 210)
+        pen.Dispose() : g.Dispose()
 
     End Sub
 
