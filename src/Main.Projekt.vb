@@ -85,8 +85,8 @@ Partial Public Class Main
             Do
                 val = i
                 _2x20.tblLCD.Controls.Add(pic_LCD(val), i + 1, 1)
-                _2x20.tblDDRAM2x20_1a.Controls.Add(lblAdres(val), i, 0)
-                _2x20.tblDDRAM2x20_1.Controls.Add(lbl_LCD(val), i, 0)
+                _2x20.tblDDRAM_1a.Controls.Add(lblAdres(val), i, 0)
+                _2x20.tblDDRAM_1.Controls.Add(lbl_LCD(val), i, 0)
                 i += 1
             Loop Until i = 20
 
@@ -94,8 +94,8 @@ Partial Public Class Main
             Do
                 val = i + 40
                 _2x20.tblLCD.Controls.Add(pic_LCD(val), i + 1, 2)
-                _2x20.tblDDRAM2x20_2a.Controls.Add(lblAdres(val), i, 0)
-                _2x20.tblDDRAM2x20_2.Controls.Add(lbl_LCD(val), i, 0)
+                _2x20.tblDDRAM_2a.Controls.Add(lblAdres(val), i, 0)
+                _2x20.tblDDRAM_2.Controls.Add(lbl_LCD(val), i, 0)
                 i += 1
             Loop Until i = 20
 
@@ -106,8 +106,8 @@ Partial Public Class Main
             Do
                 val = i
                 _2x40.tblLCD.Controls.Add(pic_LCD(val), i + 1, 1)
-                _2x40.tblDDRAM2x40_1a.Controls.Add(lblAdres(val), i, 0)
-                _2x40.tblDDRAM2x40_1.Controls.Add(lbl_LCD(val), i, 0)
+                _2x40.tblDDRAM_1a.Controls.Add(lblAdres(val), i, 0)
+                _2x40.tblDDRAM_1.Controls.Add(lbl_LCD(val), i, 0)
                 i += 1
             Loop Until i = 40
 
@@ -115,8 +115,8 @@ Partial Public Class Main
             Do
                 val = i + 40
                 _2x40.tblLCD.Controls.Add(pic_LCD(val), i + 1, 2)
-                _2x40.tblDDRAM2x40_2a.Controls.Add(lblAdres(val), i, 0)
-                _2x40.tblDDRAM2x40_2.Controls.Add(lbl_LCD(val), i, 0)
+                _2x40.tblDDRAM_2a.Controls.Add(lblAdres(val), i, 0)
+                _2x40.tblDDRAM_2.Controls.Add(lbl_LCD(val), i, 0)
                 i += 1
             Loop Until i = 40
 

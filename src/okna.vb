@@ -109,18 +109,14 @@ End Class
 
 Public Class _2x20
     Inherits oknoLCD
-    Public tblDDRAM2x20_1a, tblDDRAM2x20_1, tblDDRAM2x20_2a, tblDDRAM2x20_2 As TableLayoutPanel
     Public Sub New()
         MyBase.New(20, 2)
-        tblDDRAM2x20_1a = tblDDRAM_1a : tblDDRAM2x20_1 = tblDDRAM_1 : tblDDRAM2x20_2a = tblDDRAM_2a : tblDDRAM2x20_2 = tblDDRAM_2
     End Sub
 End Class
 
 Public Class _2x40
     Inherits oknoLCD
-    Public tblDDRAM2x40_1a, tblDDRAM2x40_1, tblDDRAM2x40_2a, tblDDRAM2x40_2 As TableLayoutPanel
     Public Sub New()
         MyBase.New(40, 2)
-        tblDDRAM2x40_1a = tblDDRAM_1a : tblDDRAM2x40_1 = tblDDRAM_1 : tblDDRAM2x40_2a = tblDDRAM_2a : tblDDRAM2x40_2 = tblDDRAM_2
     End Sub
 End Class
