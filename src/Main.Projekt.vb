@@ -9,15 +9,14 @@ Partial Public Class Main
     Private Sub rad_LCD_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles rad1x16.CheckedChanged, rad1x20.CheckedChanged, rad2x8.CheckedChanged, rad2x16.CheckedChanged, rad2x20.CheckedChanged, rad2x40.CheckedChanged, rad4x16.CheckedChanged, rad4x20.CheckedChanged
         If Not baza.LCD_ready Then Exit Sub
 
-        Dim i, val As Byte
+        Dim i As Byte
 
         If rad1x16.Checked Then
             i = 0
             Do
-                val = i
-                _1x16.tblLCD.Controls.Add(pic_LCD(val), i + 1, 2)
-                _1x16.tblDDRAM_1a.Controls.Add(lblAdres(val), i, 0)
-                _1x16.tblDDRAM_1.Controls.Add(lbl_LCD(val), i, 0)
+                _1x16.tblLCD.Controls.Add(pic_LCD(i), i + 1, 2)
+                _1x16.tblDDRAM_1a.Controls.Add(lblAdres(i), i, 0)
+                _1x16.tblDDRAM_1.Controls.Add(lbl_LCD(i), i, 0)
                 i += 1
             Loop Until i = 16
 
@@ -26,10 +25,9 @@ Partial Public Class Main
         If rad1x20.Checked Then
             i = 0
             Do
-                val = i
-                _1x20.tblLCD.Controls.Add(pic_LCD(val), i + 1, 2)
-                _1x20.tblDDRAM_1a.Controls.Add(lblAdres(val), i, 0)
-                _1x20.tblDDRAM_1.Controls.Add(lbl_LCD(val), i, 0)
+                _1x20.tblLCD.Controls.Add(pic_LCD(i), i + 1, 2)
+                _1x20.tblDDRAM_1a.Controls.Add(lblAdres(i), i, 0)
+                _1x20.tblDDRAM_1.Controls.Add(lbl_LCD(i), i, 0)
                 i += 1
             Loop Until i = 20
 
@@ -39,19 +37,17 @@ Partial Public Class Main
         If rad2x8.Checked Then
             i = 0
             Do
-                val = i
-                _2x8.tblLCD.Controls.Add(pic_LCD(val), i + 1, 1)
-                _2x8.tblDDRAM_1a.Controls.Add(lblAdres(val), i, 0)
-                _2x8.tblDDRAM_1.Controls.Add(lbl_LCD(val), i, 0)
+                _2x8.tblLCD.Controls.Add(pic_LCD(i), i + 1, 1)
+                _2x8.tblDDRAM_1a.Controls.Add(lblAdres(i), i, 0)
+                _2x8.tblDDRAM_1.Controls.Add(lbl_LCD(i), i, 0)
                 i += 1
             Loop Until i = 8
 
             i = 0
             Do
-                val = i + 40
-                _2x8.tblLCD.Controls.Add(pic_LCD(val), i + 1, 2)
-                _2x8.tblDDRAM_2a.Controls.Add(lblAdres(val), i, 0)
-                _2x8.tblDDRAM_2.Controls.Add(lbl_LCD(val), i, 0)
+                _2x8.tblLCD.Controls.Add(pic_LCD(i + 40), i + 1, 2)
+                _2x8.tblDDRAM_2a.Controls.Add(lblAdres(i + 40), i, 0)
+                _2x8.tblDDRAM_2.Controls.Add(lbl_LCD(i + 40), i, 0)
                 i += 1
             Loop Until i = 8
 
@@ -62,19 +58,17 @@ Partial Public Class Main
         If rad2x16.Checked Then
             i = 0
             Do
-                val = i
-                _2x16.tblLCD.Controls.Add(pic_LCD(val), i + 1, 1)
-                _2x16.tblDDRAM_1a.Controls.Add(lblAdres(val), i, 0)
-                _2x16.tblDDRAM_1.Controls.Add(lbl_LCD(val), i, 0)
+                _2x16.tblLCD.Controls.Add(pic_LCD(i), i + 1, 1)
+                _2x16.tblDDRAM_1a.Controls.Add(lblAdres(i), i, 0)
+                _2x16.tblDDRAM_1.Controls.Add(lbl_LCD(i), i, 0)
                 i += 1
             Loop Until i = 16
             i = 0
 
             Do
-                val = i + 40
-                _2x16.tblLCD.Controls.Add(pic_LCD(val), i + 1, 2)
-                _2x16.tblDDRAM_2a.Controls.Add(lblAdres(val), i, 0)
-                _2x16.tblDDRAM_2.Controls.Add(lbl_LCD(val), i, 0)
+                _2x16.tblLCD.Controls.Add(pic_LCD(i + 40), i + 1, 2)
+                _2x16.tblDDRAM_2a.Controls.Add(lblAdres(i + 40), i, 0)
+                _2x16.tblDDRAM_2.Controls.Add(lbl_LCD(i + 40), i, 0)
                 i += 1
             Loop Until i = 16
 
@@ -83,19 +77,17 @@ Partial Public Class Main
         If rad2x20.Checked Then
             i = 0
             Do
-                val = i
-                _2x20.tblLCD.Controls.Add(pic_LCD(val), i + 1, 1)
-                _2x20.tblDDRAM_1a.Controls.Add(lblAdres(val), i, 0)
-                _2x20.tblDDRAM_1.Controls.Add(lbl_LCD(val), i, 0)
+                _2x20.tblLCD.Controls.Add(pic_LCD(i), i + 1, 1)
+                _2x20.tblDDRAM_1a.Controls.Add(lblAdres(i), i, 0)
+                _2x20.tblDDRAM_1.Controls.Add(lbl_LCD(i), i, 0)
                 i += 1
             Loop Until i = 20
 
             i = 0
             Do
-                val = i + 40
-                _2x20.tblLCD.Controls.Add(pic_LCD(val), i + 1, 2)
-                _2x20.tblDDRAM_2a.Controls.Add(lblAdres(val), i, 0)
-                _2x20.tblDDRAM_2.Controls.Add(lbl_LCD(val), i, 0)
+                _2x20.tblLCD.Controls.Add(pic_LCD(i + 40), i + 1, 2)
+                _2x20.tblDDRAM_2a.Controls.Add(lblAdres(i + 40), i, 0)
+                _2x20.tblDDRAM_2.Controls.Add(lbl_LCD(i + 40), i, 0)
                 i += 1
             Loop Until i = 20
 
@@ -104,19 +96,17 @@ Partial Public Class Main
         If rad2x40.Checked Then
             i = 0
             Do
-                val = i
-                _2x40.tblLCD.Controls.Add(pic_LCD(val), i + 1, 1)
-                _2x40.tblDDRAM_1a.Controls.Add(lblAdres(val), i, 0)
-                _2x40.tblDDRAM_1.Controls.Add(lbl_LCD(val), i, 0)
+                _2x40.tblLCD.Controls.Add(pic_LCD(i), i + 1, 1)
+                _2x40.tblDDRAM_1a.Controls.Add(lblAdres(i), i, 0)
+                _2x40.tblDDRAM_1.Controls.Add(lbl_LCD(i), i, 0)
                 i += 1
             Loop Until i = 40
 
             i = 0
             Do
-                val = i + 40
-                _2x40.tblLCD.Controls.Add(pic_LCD(val), i + 1, 2)
-                _2x40.tblDDRAM_2a.Controls.Add(lblAdres(val), i, 0)
-                _2x40.tblDDRAM_2.Controls.Add(lbl_LCD(val), i, 0)
+                _2x40.tblLCD.Controls.Add(pic_LCD(i + 40), i + 1, 2)
+                _2x40.tblDDRAM_2a.Controls.Add(lblAdres(i + 40), i, 0)
+                _2x40.tblDDRAM_2.Controls.Add(lbl_LCD(i + 40), i, 0)
                 i += 1
             Loop Until i = 40
 
@@ -126,37 +116,33 @@ Partial Public Class Main
         If rad4x16.Checked Then
             i = 0
             Do
-                val = i
-                _4x16.tblLCD.Controls.Add(pic_LCD(val), i + 1, 1)
-                _4x16.tblDDRAM_1a.Controls.Add(lblAdres(val), i, 0)
-                _4x16.tblDDRAM_1.Controls.Add(lbl_LCD(val), i, 0)
+                _4x16.tblLCD.Controls.Add(pic_LCD(i), i + 1, 1)
+                _4x16.tblDDRAM_1a.Controls.Add(lblAdres(i), i, 0)
+                _4x16.tblDDRAM_1.Controls.Add(lbl_LCD(i), i, 0)
                 i += 1
             Loop Until i = 16
 
             i = 0
             Do
-                val = i + 40
-                _4x16.tblLCD.Controls.Add(pic_LCD(val), i + 1, 2)
-                _4x16.tblDDRAM_2a.Controls.Add(lblAdres(val), i, 0)
-                _4x16.tblDDRAM_2.Controls.Add(lbl_LCD(val), i, 0)
+                _4x16.tblLCD.Controls.Add(pic_LCD(i + 40), i + 1, 2)
+                _4x16.tblDDRAM_2a.Controls.Add(lblAdres(i + 40), i, 0)
+                _4x16.tblDDRAM_2.Controls.Add(lbl_LCD(i + 40), i, 0)
                 i += 1
             Loop Until i = 16
             i = 0
 
             Do
-                val = i + 20
-                _4x16.tblLCD.Controls.Add(pic_LCD(val), i + 1, 3)
-                _4x16.tblDDRAM_3a.Controls.Add(lblAdres(val), i, 0)
-                _4x16.tblDDRAM_3.Controls.Add(lbl_LCD(val), i, 0)
+                _4x16.tblLCD.Controls.Add(pic_LCD(i + 20), i + 1, 3)
+                _4x16.tblDDRAM_3a.Controls.Add(lblAdres(i + 20), i, 0)
+                _4x16.tblDDRAM_3.Controls.Add(lbl_LCD(i + 20), i, 0)
                 i += 1
             Loop Until i = 16
             i = 0
 
             Do
-                val = i + 60
-                _4x16.tblLCD.Controls.Add(pic_LCD(val), i + 1, 4)
-                _4x16.tblDDRAM_4a.Controls.Add(lblAdres(val), i, 0)
-                _4x16.tblDDRAM_4.Controls.Add(lbl_LCD(val), i, 0)
+                _4x16.tblLCD.Controls.Add(pic_LCD(i + 60), i + 1, 4)
+                _4x16.tblDDRAM_4a.Controls.Add(lblAdres(i + 60), i, 0)
+                _4x16.tblDDRAM_4.Controls.Add(lbl_LCD(i + 60), i, 0)
                 i += 1
             Loop Until i = 16
         End If
@@ -165,37 +151,33 @@ Partial Public Class Main
         If rad4x20.Checked Then
             i = 0
             Do
-                val = i
-                _4x20.tblLCD.Controls.Add(pic_LCD(val), i + 1, 1)
-                _4x20.tblDDRAM_1a.Controls.Add(lblAdres(val), i, 0)
-                _4x20.tblDDRAM_1.Controls.Add(lbl_LCD(val), i, 0)
+                _4x20.tblLCD.Controls.Add(pic_LCD(i), i + 1, 1)
+                _4x20.tblDDRAM_1a.Controls.Add(lblAdres(i), i, 0)
+                _4x20.tblDDRAM_1.Controls.Add(lbl_LCD(i), i, 0)
                 i += 1
             Loop Until i = 20
             i = 0
 
             Do
-                val = i + 40
-                _4x20.tblLCD.Controls.Add(pic_LCD(val), i + 1, 2)
-                _4x20.tblDDRAM_2a.Controls.Add(lblAdres(val), i, 0)
-                _4x20.tblDDRAM_2.Controls.Add(lbl_LCD(val), i, 0)
+                _4x20.tblLCD.Controls.Add(pic_LCD(i + 40), i + 1, 2)
+                _4x20.tblDDRAM_2a.Controls.Add(lblAdres(i + 40), i, 0)
+                _4x20.tblDDRAM_2.Controls.Add(lbl_LCD(i + 40), i, 0)
                 i += 1
             Loop Until i = 20
             i = 0
 
             Do
-                val = i + 20
-                _4x20.tblLCD.Controls.Add(pic_LCD(val), i + 1, 3)
-                _4x20.tblDDRAM_3a.Controls.Add(lblAdres(val), i, 0)
-                _4x20.tblDDRAM_3.Controls.Add(lbl_LCD(val), i, 0)
+                _4x20.tblLCD.Controls.Add(pic_LCD(i + 20), i + 1, 3)
+                _4x20.tblDDRAM_3a.Controls.Add(lblAdres(i + 20), i, 0)
+                _4x20.tblDDRAM_3.Controls.Add(lbl_LCD(i + 20), i, 0)
                 i += 1
             Loop Until i = 20
             i = 0
 
             Do
-                val = i + 60
-                _4x20.tblLCD.Controls.Add(pic_LCD(val), i + 1, 4)
-                _4x20.tblDDRAM_4a.Controls.Add(lblAdres(val), i, 0)
-                _4x20.tblDDRAM_4.Controls.Add(lbl_LCD(val), i, 0)
+                _4x20.tblLCD.Controls.Add(pic_LCD(i + 60), i + 1, 4)
+                _4x20.tblDDRAM_4a.Controls.Add(lblAdres(i + 60), i, 0)
+                _4x20.tblDDRAM_4.Controls.Add(lbl_LCD(i + 60), i, 0)
                 i += 1
             Loop Until i = 20
         End If
@@ -483,7 +465,7 @@ Partial Public Class Main
     Private Sub TEm_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TEm7.MouseDown, TEm6.MouseDown, TEm5.MouseDown, TEm4.MouseDown, TEm3.MouseDown, TEm2.MouseDown, TEm1.MouseDown, TEm0.MouseDown
 
         Dim temp As String
-        Dim i, j, max_j, ile, kopia As Byte
+        Dim j, kopia As Byte
 
         pik()
 
@@ -505,10 +487,9 @@ Partial Public Class Main
 
                 If Trim(TLL.Text) = "Assembler" Then
                     temp = "fonts:" & vbCrLf
-                    ile = baza.ile
-                    ' Covers characters 0 through baza.ile inclusive. j and ile are Byte, so
-                    ' baza.ile must stay below 255, or stepping j past 255 overflows.
-                    For j = 0 To ile Step 1
+                    ' Covers characters 0 through baza.ile inclusive. j is Byte, so baza.ile must
+                    ' stay below 255, or stepping j past 255 overflows.
+                    For j = 0 To baza.ile Step 1
 
                         ' Each character's image is turned into bajt and recalculated before
                         ' kopiuj_dane formats it, so these three calls must stay in this order.
@@ -526,8 +507,7 @@ Partial Public Class Main
                 ' This format adds no header line. temp starts from Nothing, which concatenates as
                 ' empty.
                 If Trim(TLL.Text) = "C source" Then
-                    ile = baza.ile
-                    For j = 0 To ile Step 1
+                    For j = 0 To baza.ile Step 1
 
                         FontNaBajty(bajt, matrix.picRAM(j).Image)
                         matrix.Przelicz_()
@@ -541,8 +521,7 @@ Partial Public Class Main
 
                 If Trim(TLL.Text) = "Pascal/Delphi" Then
                     temp = "const" & vbCrLf
-                    ile = baza.ile
-                    For j = 0 To ile Step 1
+                    For j = 0 To baza.ile Step 1
 
                         FontNaBajty(bajt, matrix.picRAM(j).Image)
                         matrix.Przelicz_()

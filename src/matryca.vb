@@ -226,7 +226,7 @@ Public Class matryca
             Main.panTXT.Controls.Add(lblTXT(i))
             With lblTXT(i)
                 .Location = New Point(5 + i * 26, 34)
-                .ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+                .ForeColor = System.Drawing.Color.FromArgb(0, 0, 0)
                 .TextAlign = ContentAlignment.MiddleCenter
                 .Size = New System.Drawing.Size(25, 16)
                 .Text = i.ToString
@@ -363,16 +363,12 @@ Public Class matryca
         pik()
 
         Dim param As New Point
-        Dim param0 As New Point
         ' Cells sit on a 25-pixel pitch, and clicks past the grid clamp to the last row or column.
         ' Example: (130, 210) gives 5 and 8, clamped to column 4, row 7.
         param.Y = point.Y \ 25
         If param.Y > 7 Then param.Y = 7
         param.X = point.X \ 25
         If param.X > 4 Then param.X = 4
-
-        param0.Y = param.Y * 25
-        param0.X = param.X * 25
 
         If matrix(param.Y, param.X) = False Then
             matrix(param.Y, param.X) = True
@@ -758,7 +754,7 @@ Public Class matryca
             Main.panRAM.Controls.Add(lblRAM(i))
             With lblRAM(i)
                 .Location = New Point(15 + i * 28, 34)
-                .ForeColor = System.Drawing.Color.FromArgb(CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
+                .ForeColor = System.Drawing.Color.FromArgb(0, 0, 0)
                 .TextAlign = ContentAlignment.MiddleCenter
                 .Size = New System.Drawing.Size(25, 16)
                 .Text = i.ToString
@@ -831,14 +827,14 @@ Public Class matryca
         ElseIf Main.TSL.Text = ("Bin (0b)") Then
             buffer = "0b"
             ' Example: 17 becomes "10001", which binarny pads to "0b00010001".
-            Main.txt0.Text = buffer & binarny(Convert.ToString(Convert.ToInt32(bajt(0).ToString(), 10), 2)).ToString()
-            Main.txt1.Text = buffer & binarny(Convert.ToString(Convert.ToInt32(bajt(1).ToString(), 10), 2)).ToString()
-            Main.txt2.Text = buffer & binarny(Convert.ToString(Convert.ToInt32(bajt(2).ToString(), 10), 2)).ToString()
-            Main.txt3.Text = buffer & binarny(Convert.ToString(Convert.ToInt32(bajt(3).ToString(), 10), 2)).ToString()
-            Main.txt4.Text = buffer & binarny(Convert.ToString(Convert.ToInt32(bajt(4).ToString(), 10), 2)).ToString()
-            Main.txt5.Text = buffer & binarny(Convert.ToString(Convert.ToInt32(bajt(5).ToString(), 10), 2)).ToString()
-            Main.txt6.Text = buffer & binarny(Convert.ToString(Convert.ToInt32(bajt(6).ToString(), 10), 2)).ToString()
-            Main.txt7.Text = buffer & binarny(Convert.ToString(Convert.ToInt32(bajt(7).ToString(), 10), 2)).ToString()
+            Main.txt0.Text = buffer & binarny(Convert.ToString(bajt(0), 2))
+            Main.txt1.Text = buffer & binarny(Convert.ToString(bajt(1), 2))
+            Main.txt2.Text = buffer & binarny(Convert.ToString(bajt(2), 2))
+            Main.txt3.Text = buffer & binarny(Convert.ToString(bajt(3), 2))
+            Main.txt4.Text = buffer & binarny(Convert.ToString(bajt(4), 2))
+            Main.txt5.Text = buffer & binarny(Convert.ToString(bajt(5), 2))
+            Main.txt6.Text = buffer & binarny(Convert.ToString(bajt(6), 2))
+            Main.txt7.Text = buffer & binarny(Convert.ToString(bajt(7), 2))
 
         Else
             If Main.TSL.Text = ("Hex (0x)") Then buffer = "0x"
@@ -998,8 +994,7 @@ Public Class matryca
         Main.OpenFile.Filter = ("(*.*)|*.*")
         Main.OpenFile.InitialDirectory = My.Computer.FileSystem.SpecialDirectories.MyDocuments
         If Main.OpenFile.ShowDialog() = DialogResult.OK Then
-            Dim filerzesun As String = Main.OpenFile.FileName
-            Dim ile_wczytano As Integer = look_file(filerzesun)
+            Dim ile_wczytano As Integer = look_file(Main.OpenFile.FileName)
             If Not ile_wczytano = 0 Then
                 czy_zapisać_lcd()
                 ' rezultat = 2 aborts before anything is cleared.
