@@ -31,9 +31,9 @@ Partial Public Class Main
         On Error Resume Next
         Dim nazwa As String = File.FileName
         czy_zapisać_lcd()
-        ' A rezultat of 2 after czy_zapisać_lcd stops the load while the current frames are still
-        ' untouched.
-        If rezultat = 2 Then Exit Sub
+        ' A Cancel in rezultat after czy_zapisać_lcd stops the load while the current frames are
+        ' still untouched.
+        If rezultat = MsgBoxResult.Cancel Then Exit Sub
         ' zapisz_plik (po odpowiedzi Tak) zaznacza plik zapisany: zaznaczenie wraca na plik
         ' kliknięty, a ponowne wywołanie go wczytuje.
         If File.FileName <> nazwa Then File.SelectedItem = nazwa : Exit Sub
@@ -120,8 +120,8 @@ Partial Public Class Main
         Next index
         FileClose(plik)
         Me.Cursor = Cursors.Default
-        ' A write error is shown and the changes stay unsaved; rezultat = 2 stops the load or the
-        ' new set that asked for this save.
+        ' A write error is shown and the changes stay unsaved; rezultat = Cancel stops the load or
+        ' the new set that asked for this save.
         If Err.Number <> 0 Then MsgBox(tekst(108)) : rezultat = MsgBoxResult.Cancel : Exit Sub
         zmiany_grafiki = False
         File.Refresh()

@@ -220,8 +220,8 @@ Partial Public Class Main
     End Sub
     Private Sub NowyS()
 
-        ' A result of 2 abandons the new project and only shows the display window again.
-        If czy_zapisać_lct() = 2 Then pokarz() : Exit Sub
+        ' A Cancel answer abandons the new project and only shows the display window again.
+        If czy_zapisać_lct() = MsgBoxResult.Cancel Then pokarz() : Exit Sub
 
         Dim i As Integer
 

@@ -149,7 +149,7 @@ Partial Public Class Main
                 End If
             Case 4
                 czy_zapisać_lcd()
-                If rezultat = 2 Then Exit Sub
+                If rezultat = MsgBoxResult.Cancel Then Exit Sub
                 adres = ""
                 matrix.wyczyść_fonty()
                 ile = 0
@@ -177,7 +177,7 @@ Partial Public Class Main
 
     Private Sub TPm0_Click(ByVal sender As Object, ByVal e As EventArgs) Handles TPm0.Click
         zakończ()
-        If czy_zapisać_lct() = 2 Then Exit Sub
+        If czy_zapisać_lct() = MsgBoxResult.Cancel Then Exit Sub
         OpenFile.Filter = "(*.lct)|*.lct"
         If OpenFile.ShowDialog() = DialogResult.OK Then wczytaj_projekt(OpenFile.FileName)
     End Sub

@@ -6,7 +6,7 @@ Module baza
     Public LCD_ready, kursor, koniec As Boolean
     Public memory(99, 10) As Byte, memoryIndex, memoryUp As Integer, memoryBlokada As Boolean
     Public zmiany_grafiki, zmiany_nazwy As Boolean
-    Public rezultat As MsgBoxResult     ' odpowiedź MsgBox, 2 = anuluj
+    Public rezultat As MsgBoxResult     ' odpowiedź MsgBox
     Public adres As String = ""         ' ścieżka pliku .lcd
     Public nr_znaku, indexDrag, etykiety As Integer
     Public kontrola As Point

@@ -997,8 +997,8 @@ Public Class matryca
             Dim ile_wczytano As Integer = look_file(Main.OpenFile.FileName)
             If Not ile_wczytano = 0 Then
                 czy_zapisać_lcd()
-                ' rezultat = 2 aborts before anything is cleared.
-                If rezultat = 2 Then Exit Sub
+                ' A Cancel in rezultat aborts before anything is cleared.
+                If rezultat = MsgBoxResult.Cancel Then Exit Sub
                 ' Loading must not add undo steps. The lock stays on until a click or a drop
                 ' clears it.
                 memoryBlokada = True
