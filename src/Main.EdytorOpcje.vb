@@ -7,7 +7,6 @@ Partial Public Class Main
     Public WithEvents File As Microsoft.VisualBasic.Compatibility.VB6.FileListBox
     Public WithEvents Drive As Microsoft.VisualBasic.Compatibility.VB6.DriveListBox
     Public WithEvents Folder As Microsoft.VisualBasic.Compatibility.VB6.DirListBox
-    Public Shared Property Graphics As System.Drawing.Graphics
 
 
     Public Sub Folder_Change(ByVal sender As Object, ByVal e As System.EventArgs) Handles Folder.Change

@@ -331,18 +331,4 @@ Partial Public Class Main
     Private mouseOffset As Point
 #End Region
 #End Region
-
-#Region "Private MOVE"
-    ''' <summary>
-    ''' Shared, so this field belongs to the class rather than to a form instance. Every Main reads
-    ''' and writes the same Graphics reference, and a second open Main would replace what the first
-    ''' one stored here.
-    ''' </summary>
-    Shared graphicsValue As System.Drawing.Graphics
-    ''' <summary>
-    ''' Shared and never reset by its declaration, so it starts at 0 and then keeps its last value
-    ''' for the whole run, even after the Main that set it has closed.
-    ''' </summary>
-    Shared heights As Integer
-#End Region
 End Class

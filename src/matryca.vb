@@ -5,14 +5,10 @@ Public Class matryca
     Dim wiersz(9) As Boolean
     Dim kolumna(15) As Boolean
     Dim row, column As Integer
-    Dim linia As Integer
 
     ' --------------- FONTY ---------------------------------------------------------
     Public fontTEMP As New Bitmap(15, 24)
 
-    ' -------------------------------------------------------------------------------
-    Private Shared graphicsValue As Graphics
-    Private Shared heights As Integer
     Dim znaki(31, 10) As Byte
 
     ' --------------- RAM -----------------------------------------------------------
