@@ -1043,9 +1043,9 @@ Public Class matryca
         ' funkcja pomocnicza ( wczytuje z pliku C fonty i zwraca liczbe znakow
 
         On Error Resume Next
-        Dim dtrumien2 As String
-        Dim dtrumien As String
-        Dim bbb As Byte
+        Dim wartość As String
+        Dim linia As String
+        Dim ile_znaków As Byte
         Dim n As Integer
 
         ' A missing file returns 0, which the caller reports as nothing loaded.
@@ -1053,26 +1053,26 @@ Public Class matryca
 
         Main.Cursor = Cursors.WaitCursor
 
-        Dim pierwsza As System.IO.StreamReader
+        Dim czytnik As System.IO.StreamReader
         ' Encoding.Default is the system ANSI code page.
-        pierwsza = FileIO.FileSystem.OpenTextFileReader(plik, System.Text.Encoding.Default)
+        czytnik = FileIO.FileSystem.OpenTextFileReader(plik, System.Text.Encoding.Default)
 
-        Do Until pierwsza.EndOfStream = True 'dwa przejscia ldebug
+        Do Until czytnik.EndOfStream = True 'dwa przejscia ldebug
             ' At most 31 glyph lines are read, so a load fills slots 0..30.
-            If bbb = 31 Then Exit Do
-            dtrumien = Trim(pierwsza.ReadLine()) ' pobierz substring roboczy
-            dtrumien = dtrumien.Replace(vbTab, "")           ' usuniecie tabulacji i poprawa bledu
+            If ile_znaków = 31 Then Exit Do
+            linia = Trim(czytnik.ReadLine()) ' pobierz substring roboczy
+            linia = linia.Replace(vbTab, "")           ' usuniecie tabulacji i poprawa bledu
 
             ' Only lines starting with ".db", "const char" (data after "{") or "font" (data after
             ' "(") are parsed. The match ignores case, and other lines are skipped.
-            If LCase(Left(dtrumien, 3)) = ".db" Then
-                dtrumien = Trim(Mid(dtrumien, 4))
-            ElseIf LCase(Left(dtrumien, 10)) = "const char" Then
-                n = InStr(dtrumien, "{")
-                dtrumien = Trim(Mid(dtrumien, n + 1))
-            ElseIf LCase(Left(dtrumien, 4)) = "font" And InStr(dtrumien, "(") > 0 Then
-                n = InStr(dtrumien, "(")
-                dtrumien = Trim(Mid(dtrumien, n + 1))
+            If LCase(Left(linia, 3)) = ".db" Then
+                linia = Trim(Mid(linia, 4))
+            ElseIf LCase(Left(linia, 10)) = "const char" Then
+                n = InStr(linia, "{")
+                linia = Trim(Mid(linia, n + 1))
+            ElseIf LCase(Left(linia, 4)) = "font" And InStr(linia, "(") > 0 Then
+                n = InStr(linia, "(")
+                linia = Trim(Mid(linia, n + 1))
             Else
                 Continue Do
             End If
@@ -1080,27 +1080,27 @@ Public Class matryca
             ' Each line yields exactly eight values split on commas. Once the line runs out,
             ' Val("") gives 0, so short lines pad with zero rows. Example: ".db
             ' $1F,0x11,0b10001,17" gives 31, 17, 17, 17, 0, 0, 0, 0.
-            For xx = 0 To 7 ' uzupełnianie do 7
-                n = InStr(dtrumien, ",") ' pozycja przecinka
-                If n = 0 Then n = Len(dtrumien) + 1
+            For r = 0 To 7 ' uzupełnianie do 7
+                n = InStr(linia, ",") ' pozycja przecinka
+                If n = 0 Then n = Len(linia) + 1
                 ' A trailing "}" or ")" (and ";") of the last value is cut off, so prefixed values
                 ' parse too. Prefixed values get overwritten below.
-                dtrumien2 = Left(dtrumien, n - 1).TrimEnd(";"c, "}"c, ")"c, " "c) ' następne tablice
-                znaki(bbb, xx) = Val(dtrumien2) ' wpisanie pierwszej tablicy
+                wartość = Left(linia, n - 1).TrimEnd(";"c, "}"c, ")"c, " "c) ' następne tablice
+                znaki(ile_znaków, r) = Val(wartość) ' wpisanie pierwszej tablicy
                 ' "$" and "0x" parse as hex, "0b" as binary. These prefix checks are
                 ' case-sensitive.
-                If Left(dtrumien2, 1) = "$" Then znaki(bbb, xx) = Convert.ToInt32(Mid(dtrumien2, 2), 16)
-                If Left(dtrumien2, 2) = "0x" Then znaki(bbb, xx) = Convert.ToInt32(Mid(dtrumien2, 3), 16)
-                If Left(dtrumien2, 2) = "0b" Then znaki(bbb, xx) = Convert.ToInt32(Mid(dtrumien2, 3), 2)
-                dtrumien = Trim(Mid(dtrumien, n + 1))
-            Next xx
-            bbb += 1
+                If Left(wartość, 1) = "$" Then znaki(ile_znaków, r) = Convert.ToInt32(Mid(wartość, 2), 16)
+                If Left(wartość, 2) = "0x" Then znaki(ile_znaków, r) = Convert.ToInt32(Mid(wartość, 3), 16)
+                If Left(wartość, 2) = "0b" Then znaki(ile_znaków, r) = Convert.ToInt32(Mid(wartość, 3), 2)
+                linia = Trim(Mid(linia, n + 1))
+            Next r
+            ile_znaków += 1
 
         Loop
 
         Main.Cursor = Cursors.Default
-        pierwsza.Close()
-        Return bbb
+        czytnik.Close()
+        Return ile_znaków
 
         ' wczytane znaki
 
