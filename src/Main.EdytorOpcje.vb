@@ -184,7 +184,7 @@ Partial Public Class Main
         cbJęzyk.Text = ""
     End Sub
 
-    Private Sub TabPage3Sim_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabPage3Projekt.MouseDown
+    Private Sub TabPage3Projekt_MouseDown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TabPage3Projekt.MouseDown
         kursor_off()
     End Sub
 
@@ -240,11 +240,11 @@ Partial Public Class Main
 
     End Sub
 
-    Private Sub timGEN_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles timRun.Tick
+    Private Sub timRun_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles timRun.Tick
         takt()
     End Sub
 
-    Private Sub txtCzas_MouseDown(ByVal sender As Object, _
+    Private Sub TPg0_MouseDown(ByVal sender As Object, _
 ByVal e As System.Windows.Forms.MouseEventArgs) Handles TPg0.MouseDown
         kursor_off()
     End Sub
@@ -297,7 +297,7 @@ ByVal e As System.Windows.Forms.MouseEventArgs) Handles TPg0.MouseDown
 
     End Sub
 
-    Private Sub chkPętla_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkBlokada.CheckedChanged
+    Private Sub chkBlokada_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkBlokada.CheckedChanged
         ' Unchecking chkBlokada calls MaxCLR. Checking it does nothing here.
         If chkBlokada.Checked = False Then matrix.MaxCLR()
     End Sub
@@ -310,7 +310,7 @@ ByVal e As System.Windows.Forms.MouseEventArgs) Handles TPg0.MouseDown
         www("http://www.lcdtools.example/info/update.html")
     End Sub
 
-    Private Sub TabPage4Opcje_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles TabPage5Opcje.Paint
+    Private Sub TabPage5Opcje_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles TabPage5Opcje.Paint
         ' Every paint of the options tab arms timKolory again, so the grids are redrawn after the
         ' tab has painted.
         timKolory.Enabled = True

@@ -183,7 +183,7 @@ Partial Public Class Main
         End If
 
     End Sub
-    Private Sub chkNoCLR_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TPm8.MouseClick
+    Private Sub TPm8_MouseClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TPm8.MouseClick
 
         ' Running timers and the cursor are stopped first so they do not change the screen while
         ' the entry is rewritten.

@@ -56,7 +56,7 @@ Partial Public Class Main
     End Sub
 #End Region
 
-#Region " Matryca w TimertimatrixTick "
+#Region " Matryca w timMatrix_Tick "
     Private Sub timMatrix_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles timMatrix.Tick
         If Control.MouseButtons = MouseButtons.Left Then
             Dim p As Point = PicMatryca.PointToClient(Control.MousePosition)

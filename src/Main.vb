@@ -323,7 +323,7 @@ Partial Public Class Main
     Private klawisz As Byte  'Wciśnięty klawisz 
     Private matrix As matryca
 
-#Region "Matryca w TimertimatrixTick"
+#Region "Matryca w timMatrix_Tick"
     ''' <summary>
     ''' Point is a structure, so this field starts at (0, 0) and an assignment copies the value.
     ''' Changing X or Y on a copy taken from here leaves the field itself unchanged.
